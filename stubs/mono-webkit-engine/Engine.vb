@@ -92,7 +92,6 @@ Public Class Engine
     Public Event ContextMenuShown As ContextMenuEventHandler
     Public Event NavigationRequested As NavigationRequestedEventHandler
 
-
     Public ReadOnly Property Initialized As Boolean
     Public ReadOnly Property Window As IWindow
     Public Property Offline As Boolean
